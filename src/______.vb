@@ -35,7 +35,7 @@ Public Class 开机启动选择
 
         lReturn = GetPrivateProfileString(sSection, sAppName, sDefault, sReturn, lLen, sFileName)
 
-        GetINI = Microsoft.VisualBasic.Left$(sReturn, InStr(sReturn, Chr$(0), CompareMethod.Text) - 1)
+        GetINI = Microsoft.VisualBasic.Left$(sReturn, InStr(sReturn, Chr(0), CompareMethod.Text) - 1)
     End Function
     '写 
     Private Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Int32
