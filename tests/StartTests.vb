@@ -1,0 +1,35 @@
+' Jobs 1, 2 and 14: the splash, the main window and quitting.
+<Collection("program")>
+Public Class StartTests
+
+    <Fact>
+    Public Sub SplashFetchesTheSettingsAndShowsTheMainWindow()
+        Ready()
+        For Each name In {"shegui.ini", "sn.ini", "sheguifont.ttf", "设鬼升级组件.exe", "bg.jpg"}
+            Assert.True(File.Exists(Folder & name), name)
+        Next
+        Assert.False(OnUI(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) TypeOf f Is 设鬼搜索.star)))
+    End Sub
+
+    <Fact>
+    Public Sub MainWindowShowsTheWebLinksAndTheCreditFromSnIni()
+        Ready()
+        Dim main = Forms.Form1
+        Assert.Equal("http://www.hao123.com", OnUI(Function() main.link1.Tag))
+        Assert.Equal(Color.Gold, OnUI(Function() main.网页.ForeColor))
+        Assert.NotNull(OnUI(Function() main.BackgroundImage))
+        Dim credit = File.ReadAllLines(Folder & "sn.ini").First(Function(l) l.StartsWith("author=")).Substring(7)
+        Assert.Equal(credit, OnUI(Function() main.Label6.Text))
+        Assert.True(Until(Function() main.开机启动设置MenuItem1.Text = "开机启动设置(关)" OrElse main.开机启动设置MenuItem1.Text = "开机启动设置(开)"))
+        Assert.True(Until(Function() File.Exists(Folder & "screenpaint.exe"), 20))
+    End Sub
+
+    <Fact>
+    Public Sub QuittingDeletesSnIniAndWritesTheDesktopShortcut()
+        Ready()
+        Dim shortcut = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) & "\设鬼搜索.lnk"
+        File.Delete(shortcut)
+        Assert.True(QuitAnotherMainWindow())
+        Assert.Contains("TargetPath=" & Application.StartupPath & "\设鬼搜索.exe", File.ReadAllLines(shortcut))
+    End Sub
+End Class
