@@ -33,7 +33,3 @@ long CoCreateInstance(const void *clsid, void *outer, unsigned int context, cons
     *out = &shell;
     return 0;
 }
-
-long CoInitialize(void *reserved) { return 0; }
-
-long CoInitializeEx(void *reserved, unsigned int flags) { return 0; }

@@ -75,9 +75,9 @@ Module Program
     End Function
 
     ' Calls a form's own event handler, as a click or other event would.
-    Public Sub Fire(ByVal target As Object, ByVal handler As String, Optional ByVal e As EventArgs = Nothing)
+    Public Sub Fire(ByVal target As Object, ByVal handler As String, Optional ByVal e As EventArgs = Nothing, Optional ByVal sender As Object = Nothing)
         OnUI(Sub() target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).
-            Invoke(target, {target, If(e, EventArgs.Empty)}))
+            Invoke(target, {If(sender, target), If(e, EventArgs.Empty)}))
     End Sub
 
     ' Closes the message boxes the program shows and returns their texts.
@@ -111,7 +111,7 @@ Module Program
 
     ' Shows another main window and quits it as the user does; returns whether that deleted sn.ini,
     ' which is put back for the other tests.
-    Public Function QuitAnotherMainWindow(Optional ByVal sn As String = Nothing) As Boolean
+    Public Function QuitAnotherMainWindow(Optional ByVal whileOpen As Action(Of 设鬼搜索.Form1) = Nothing, Optional ByVal sn As String = Nothing) As Boolean
         Dim kept = File.ReadAllBytes(Folder & "sn.ini")
         If sn IsNot Nothing Then File.WriteAllText(Folder & "sn.ini", sn)
         Try
@@ -120,6 +120,7 @@ Module Program
                                 f.Show()
                                 Return f
                             End Function)
+            If whileOpen IsNot Nothing Then whileOpen(main)
             OnUI(Sub() main.Close())
             Return Not File.Exists(Folder & "sn.ini")
         Finally

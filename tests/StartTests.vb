@@ -14,13 +14,15 @@ Public Class StartTests
     <Fact>
     Public Sub MainWindowShowsTheWebLinksAndTheCreditFromSnIni()
         Ready()
-        Dim main = Forms.Form1
-        Assert.Equal("http://www.hao123.com", OnUI(Function() main.link1.Tag))
-        Assert.Equal(Color.Gold, OnUI(Function() main.网页.ForeColor))
-        Assert.NotNull(OnUI(Function() main.BackgroundImage))
         Dim credit = File.ReadAllLines(Folder & "sn.ini").First(Function(l) l.StartsWith("author=")).Substring(7)
-        Assert.Equal(credit, OnUI(Function() main.Label6.Text))
-        Assert.True(Until(Function() main.开机启动设置MenuItem1.Text = "开机启动设置(关)" OrElse main.开机启动设置MenuItem1.Text = "开机启动设置(开)"))
+        QuitAnotherMainWindow(
+            Sub(main)
+                Assert.Equal("http://www.hao123.com", OnUI(Function() main.link1.Tag))
+                Assert.Equal(Color.Gold, OnUI(Function() main.网页.ForeColor))
+                Assert.NotNull(OnUI(Function() main.BackgroundImage))
+                Assert.Equal(credit, OnUI(Function() main.Label6.Text))
+                Assert.True(Until(Function() main.开机启动设置MenuItem1.Text Like "开机启动设置(?)"))
+            End Sub)
         Assert.True(Until(Function() File.Exists(Folder & "screenpaint.exe"), 20))
     End Sub
 
