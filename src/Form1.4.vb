@@ -937,7 +937,7 @@ Partial Public Class Form1
                 ' Two-byte form: the high bits go into a 110xxxxx byte and the low 6 bits into a
                 ' 10xxxxxx byte. For example, é (233) gives 233 \ 64 = 3 Or 192 = &HC3 and 233 And
                 ' 63 = 41 Or 128 = &HA9, so the output is %C3%A9.
-                uch = "%" & Hex(nAsc \ 64 Or 192) & Hex(nAsc And 63 Or 128)
+                uch = "%" & Hex(nAsc \ 64 Or 192) & "%" & Hex(nAsc And 63 Or 128)
                 szRet = szRet & uch
             Else
                 ' Three-byte form. For example, 中 (20013) gives 4 Or 224 = &HE4, then (312 And 63)

@@ -5,8 +5,13 @@
 Namespace Global.System.Diagnostics
     Public Class Process
         Public Shared Function Start(ByVal fileName As String) As Object
-            ' The shell ignores trailing spaces in a file name.
-            Dim info As New ProcessStartInfo("xdg-open", """" & fileName.TrimEnd() & """") With {.UseShellExecute = False}
+            ' The shell ignores trailing spaces in a file name; backslashes before the closing quote are
+            ' doubled, or they would escape it.
+            Dim argument As String = fileName.TrimEnd()
+            argument &= New String("\"c, argument.Length - argument.TrimEnd("\"c).Length)
+            ' Run by bash: the sh of this machine would read the backslashes of a Windows-style name
+            ' as escapes.
+            Dim info As New ProcessStartInfo("bash", "/usr/bin/xdg-open """ & argument & """") With {.UseShellExecute = False}
             Dim framework As Type = GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process")
             Return framework.GetMethod("Start", {GetType(ProcessStartInfo)}).Invoke(Nothing, {info})
         End Function

@@ -50,7 +50,7 @@ Public Class WindowTests
     End Sub
 
     Private Sub AddSite(ByVal name As String, ByVal url As String)
-        Post(Sub() Forms.网址收藏夹.Button1.PerformClick())
+        Post(Sub() Fire(Forms.网址收藏夹, "Button1_Click"))
         Assert.True(Until(Function() Forms.自定义网址.Visible))
         OnUI(Sub()
                  Forms.自定义网址.TextBox1.Text = name
@@ -84,7 +84,7 @@ Public Class WindowTests
         Ready()
         Fire(Forms.Form1, "网址收藏_Click")
         Dim before = OnUI(Function() Forms.Form1.GetINI("favorite", "count", "0", Folder & "favorite.ini"))
-        Post(Sub() Forms.网址收藏夹.Button1.PerformClick())
+        Post(Sub() Fire(Forms.网址收藏夹, "Button1_Click"))
         Assert.True(Until(Function() Forms.自定义网址.Visible))
         Post(Sub()
                  Forms.自定义网址.TextBox1.Text = "站酷"
