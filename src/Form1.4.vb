@@ -932,7 +932,7 @@ Partial Public Class Form1
             ' single raw character.
             If (nAsc And 65408) = 0 Then
                 szRet = szRet & wch
-            ElseIf (nAsc And 61440) = 0 Then
+            ElseIf (nAsc And 63488) = 0 Then
 
                 ' Two-byte form: the high bits go into a 110xxxxx byte and the low 6 bits into a
                 ' 10xxxxxx byte. For example, é (233) gives 233 \ 64 = 3 Or 192 = &HC3 and 233 And

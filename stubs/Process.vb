@@ -9,6 +9,8 @@ Namespace Global.System.Diagnostics
             ' doubled, or they would escape it.
             Dim argument As String = fileName.TrimEnd()
             argument &= New String("\"c, argument.Length - argument.TrimEnd("\"c).Length)
+            ' The shell opens a name that begins with "www." as a web address.
+            If argument.StartsWith("www.", StringComparison.OrdinalIgnoreCase) Then argument = "http://" & argument
             ' Run by bash: the sh of this machine would read the backslashes of a Windows-style name
             ' as escapes.
             Dim info As New ProcessStartInfo("bash", "/usr/bin/xdg-open """ & argument & """") With {.UseShellExecute = False}

@@ -2,7 +2,7 @@
 # stand-in and points the program at them. Everything it starts is stopped when the shell exits.
 stubs=$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)
 mkdir -p "$stubs/bin" "$stubs/www/down"
-for dll in kernel32 user32 ole32; do
+for dll in kernel32 user32; do
     gcc -shared -fPIC -o "$stubs/bin/lib$dll.so" "$stubs/$dll.c" || return 1
 done
 # The program's own font is not to be had: a Debian font stands in for it. (Its family is not

@@ -1,17 +1,18 @@
-' Jobs 4, 6, 7, 8, 10 and 11: what the main window hands to the browser, and the double-click.
+' Jobs 4, 6, 7, 8, 10 and 11: what the main window hands to the browser, and the double-click (show the desktop).
 <Collection("program")>
 Public Class AddressTests
 
     <Theory>
-    <InlineData("图库_Click", "http://www.58pic.com/tupian/ZhongWen test.html")>
-    <InlineData("模型3D_Click", "http://www.cgmodel.cn/search.php?mod=forum&orderby=lastpost&ascdesc=desc&searchsubmit=yes&kw=%D6%D0%CE%C4%20%74%65%73%74")>
-    <InlineData("名博微信_Click", "http://s.weibo.com/user/%E4%B8%AD%E6%96%87 test&Refer=SUer_box")>
-    Public Sub EngineButtonOpensTheCategorySearchWithTheTypedText(ByVal category As String, ByVal expected As String)
+    <InlineData("图库_Click", "百度_Click", "http://www.58pic.com/tupian/ZhongWen test.html")>
+    <InlineData("图标_Click", "必应_Click", "http://www.easyicon.net/iconsearch/中文 test")>
+    <InlineData("模型3D_Click", "百度_Click", "http://www.cgmodel.cn/search.php?mod=forum&orderby=lastpost&ascdesc=desc&searchsubmit=yes&kw=%D6%D0%CE%C4%20%74%65%73%74")>
+    <InlineData("名博微信_Click", "百度_Click", "http://s.weibo.com/user/%E4%B8%AD%E6%96%87 test&Refer=SUer_box")>
+    Public Sub EngineButtonOpensTheCategorySearchWithTheTypedText(ByVal category As String, ByVal engine As String, ByVal expected As String)
         Ready()
         Dim main = Forms.Form1
         Fire(main, category)
         OnUI(Sub() main.sosuotxt.Text = "中文 test")
-        Assert.Equal({expected}, Opened(Sub() Fire(main, "百度_Click")))
+        Assert.Equal({expected}, Opened(Sub() Fire(main, engine)))
     End Sub
 
     <Fact>
@@ -52,8 +53,9 @@ Public Class AddressTests
     Public Sub DoubleClickLeavesTheProgramRunning()
         Ready()
         Dim main = Forms.Form1
-        Dim failure = Record.Exception(Sub() Fire(main, "Form1_DoubleClick"))
-        Assert.True(failure Is Nothing OrElse TypeOf failure.GetBaseException() Is NotImplementedException)
+        ' Any exception fails the test. Without a window manager Mono reads the main window back as
+        ' Normal, so the minimising itself is seen only under one.
+        Fire(main, "Form1_DoubleClick")
         Assert.True(OnUI(Function() main.Visible))
     End Sub
 End Class

@@ -69,16 +69,16 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub FaviconIsFetchedFromTheSiteRootOrThePageLink()
+    Public Sub FaviconIsFetchedFromTheSiteRootOrTheLinkOnItsRootPage()
         Ready()
         Dim extractor = OnUI(Function()
                                  Dim f = Forms.网站图标提取
                                  f.Show()
-                                 My.Computer.Clipboard.SetText("http://icons.example/index.html")
+                                 My.Computer.Clipboard.SetText("http://icons.example/")
                                  Return f
                              End Function)
         Fire(extractor, "Button1_Click")
-        Assert.Equal("http://icons.example/index.html", OnUI(Function() extractor.TextBox1.Text))
+        Assert.Equal("http://icons.example/", OnUI(Function() extractor.TextBox1.Text))
         Fire(extractor, "Button2_Click")
         Assert.True(File.Exists(Folder & "favicon\icons.example.ico"))
         Assert.NotNull(OnUI(Function() extractor.Button6.BackgroundImage))
@@ -156,6 +156,7 @@ Public Class RuleTests
         Assert.Equal("", main.GBKEncode(""))
         Assert.Equal("%E4%B8%AD", main.UTF8EncodeURI("中"))
         Assert.Equal("%C3%A9 a", main.UTF8EncodeURI("é a"))
+        Assert.Equal("%E0%A4%85", main.UTF8EncodeURI("अ"))
         Assert.Equal("", main.UTF8EncodeURI(""))
     End Sub
 End Class

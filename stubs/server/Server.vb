@@ -1,7 +1,8 @@
 ' Stand-in for the program's download server and the sites it reads (www.designsearch.example,
 ' files.example, and any site given to the favicon extractor), reached through http_proxy.
 ' It answers proxy-form requests ("GET http://host/path HTTP/1.1") from a folder:
-' FOLDER/host/path when that file is there, else FOLDER/path; anything else is 404.
+' FOLDER/host/path when that file or folder is there, else FOLDER/path; a folder gives its
+' index.html; anything else is 404.
 ' Usage: mono server.exe PORT FOLDER
 Imports System.IO
 Imports System.Net
@@ -44,7 +45,9 @@ Module Server
                 End If
                 Dim relative As String = Uri.UnescapeDataString(target.Split("?"c)(0)).TrimStart("/"c)
                 Dim file As String = Path.Combine(root, host.Split(":"c)(0), relative)
-                If Not IO.File.Exists(file) Then file = Path.Combine(root, relative)
+                If Not IO.File.Exists(file) AndAlso Not Directory.Exists(file) Then file = Path.Combine(root, relative)
+                ' A folder, the site's root included, is answered with its index page.
+                If Directory.Exists(file) Then file = Path.Combine(file, "index.html")
                 Dim body As Byte(), status As String
                 If request(0) = "GET" AndAlso IO.File.Exists(file) AndAlso Path.GetFullPath(file).StartsWith(root) Then
                     body = IO.File.ReadAllBytes(file)
