@@ -899,8 +899,8 @@ Partial Public Class Form1
 
         Dim i As Integer
         For i = 0 To aBuffer.Length - 1
-            ' For example, "A" becomes byte 65, which is written as "%41".
-            sOut = sOut & "%" & Hex(aBuffer(i))
+            ' For example, "A" becomes byte 65, which is written as "%41", and a tab "%09".
+            sOut = sOut & "%" & Hex(aBuffer(i)).PadLeft(2, "0"c)
         Next
 
         Return sOut
@@ -1027,13 +1027,13 @@ Partial Public Class Form1
         mailMsg.From = New MailAddress("sender@mail.example")
 
         '添加收件人
-        mailMsg.To.Add("receiver@mail.example")
+        mailMsg.To.Add(ReceiveAddress)
 
         '邮件标题与正文
         mailMsg.Subject = Subject
         mailMsg.Body = Content
 
-        ' The Finally block disposes mailMsg on both the success path and the failure path.
+        ' The Finally block disposes mailMsg and the client on both the success path and the failure path.
         Try
             '执行发送
             client.Send(mailMsg)
@@ -1044,6 +1044,7 @@ Partial Public Class Form1
         Finally
             '释放资源
             mailMsg.Dispose()
+            client.Dispose()
         End Try
     End Function
 

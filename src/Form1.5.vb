@@ -204,6 +204,7 @@ Partial Public Class Form1
 
     Private Sub bgno_TextChanged(sender As System.Object, e As System.EventArgs) Handles bgno.TextChanged
         On Error Resume Next
+        Dim shownImage As Image = Me.BackgroundImage
         If bgno.Text = 0 Then
             Me.BackgroundImage = Image.FromFile(appath & "\设鬼搜索初始化\bg.jpg")
             Dim ttt As String = GetINI("sn", "author", "", snpath)
@@ -283,6 +284,9 @@ Partial Public Class Form1
             Dim ttt2 As String = GetINI("sn", "authorlink10", "", snpath)
             bgno.Tag = ttt2
         End If
+        ' The replaced picture is released, and the credit shows only when it has an author.
+        If shownImage IsNot Nothing AndAlso Me.BackgroundImage IsNot shownImage Then shownImage.Dispose()
+        Label6.Visible = Label6.Text <> ""
         If bgno.Tag = "" Then
             Label6.Cursor = Cursors.Default
             Exit Sub

@@ -24,11 +24,11 @@ Partial Public Class Form1
         If sosuoClick.Text = "3D模型云完成" And e.Url.ToString = WebBrowser1.Url.ToString And WebBrowser1.Url.ToString <> "http://www.moxingyun.com/" Then '否则重定向网页后自动浏览器打开
             System.Diagnostics.Process.Start(WebBrowser1.Url.ToString)
 
-        ElseIf sosuoClick.Text = "3D模型云" Then
+        ElseIf sosuoClick.Text = "3D模型云" AndAlso WebBrowser1.Document.All("key") IsNot Nothing Then
 
 
-            ' The page needs an element whose id or name is key. Without it, this call fails
-            ' before the label changes, so no click is sent.
+            ' The page needs an element whose id or name is key. A page without it, such as an
+            ' error or redirect page, is passed over and the label waits for the next page.
             WebBrowser1.Document.All("key").SetAttribute("value", sosuotxt.Text)  'key为输入框的id ，一开始设置再继续
             For Each element66 As HtmlElement In WebBrowser1.Document.GetElementsByTagName("input")
                 ' Option Compare Text makes this match ignore case. It still has to equal the
@@ -74,7 +74,7 @@ Partial Public Class Form1
         If sosuoClick.Text = "材质模型云完成" And e.Url.ToString = WebBrowser1.Url.ToString And WebBrowser1.Url.ToString <> "http://www.moxingyun.com/vray/bzcz/" Then '否则重定向网页后自动浏览器打开
             System.Diagnostics.Process.Start(WebBrowser1.Url.ToString)
 
-        ElseIf sosuoClick.Text = "材质模型云" Then
+        ElseIf sosuoClick.Text = "材质模型云" AndAlso WebBrowser1.Document.All("key") IsNot Nothing Then
 
 
             ' Same field id and button class as the 3D模型云 search.

@@ -34,7 +34,8 @@ Public Class 网站图标提取
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         ' The preview is cleared first, so a failed fetch never leaves the previous site's icon on
-        ' show.
+        ' show. Its image is released, so the file it came from can be fetched again.
+        If Button6.BackgroundImage IsNot Nothing Then Button6.BackgroundImage.Dispose()
         Button6.BackgroundImage = Nothing
         On Error Resume Next
         Dim ip As String
@@ -125,7 +126,10 @@ Public Class 网站图标提取
         If GetFileName = "." Or GetFileName = ".." Then GetFileName = ""
     End Function
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        If Button6.BackgroundImage IsNot Nothing Then Button6.BackgroundImage.Dispose()
         Button6.BackgroundImage = Nothing
+        ' An address that cannot be read gives the same message as an icon that cannot be fetched.
+        On Error GoTo 读取失败
         Dim sHTMLall, oneLine, sTmp2 As String '声明3个字符串变量，以存储读取的源码，暂时读取的一行代码，临时存储的源码中所需的某行符号的文字
         Dim wc As New Net.WebClient
         ' The page is always decoded as UTF-8, whatever charset the page declares.
@@ -137,6 +141,8 @@ Public Class 网站图标提取
 
         Dim html As String
         Dim wc2 As New Net.WebClient
+        ' A link without its site, such as "/img/a.ico" or "//host/a.ico", is taken from the page's address.
+        wc2.BaseAddress = TextBox1.Text
         html = RichTextBox1.Text
 
         Dim sRows, X As Integer
@@ -150,19 +156,19 @@ Public Class 网站图标提取
             If InStr(oneLine, "favicon", CompareMethod.Text) Then
 
                 On Error Resume Next
-                If sTmp2.Substring(0, 6) = "href=""" Then
+                If InStr(oneLine, "href=""") Then
                     ' For `<link rel="icon" href="/img/a.ico">`, the text after href=" is taken,
                     ' then cut at the next quote, giving "/img/a.ico".
                     sTmp2 = Split(oneLine, "href=""", Compare:=CompareMethod.Text)(1)
                     sTmp2 = Split(sTmp2, """", Compare:=CompareMethod.Text)(0)
 
-                ElseIf sTmp2.Substring(0, 6) = "href='" Then
+                ElseIf InStr(oneLine, "href='") Then
                     sTmp2 = Split(oneLine, "href='", Compare:=CompareMethod.Text)(1)
                     sTmp2 = Split(sTmp2, "'", Compare:=CompareMethod.Text)(0)
 
                 End If
                 ' Under Option Compare Text this test also accepts "HTTP" or "Http".
-                If sTmp2.Substring(0, 4) = "http" Then
+                If Strings.Left(sTmp2, 4) = "http" Then
 
 
                     If My.Computer.FileSystem.DirectoryExists(path + "\设鬼搜索初始化\favicon\") Then
@@ -198,7 +204,7 @@ Public Class 网站图标提取
                 Else
                     If My.Computer.FileSystem.DirectoryExists(path + "\设鬼搜索初始化\favicon\") Then
 
-                        wc2.DownloadFile("http:" + sTmp2, path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2))
+                        wc2.DownloadFile(sTmp2, path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2))
                         If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2)) Then
 
                             TextBox1.Text = "提取成功"
@@ -212,7 +218,7 @@ Public Class 网站图标提取
                     Else
 
                         System.IO.Directory.CreateDirectory(path + "\设鬼搜索初始化\favicon\")
-                        wc2.DownloadFile("http:" + sTmp2, path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2))
+                        wc2.DownloadFile(sTmp2, path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2))
                         If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2)) Then
 
                             TextBox1.Text = "提取成功"
@@ -232,7 +238,11 @@ Public Class 网站图标提取
             End If
             X = X + 1 '每次循环，X增1，即指向下一行
         Loop
+        Exit Sub
 
-
+读取失败:
+        If reader IsNot Nothing Then reader.Close()
+        TextBox1.Text = "这网站太牛了，设鬼也无能为力"
+        Button6.Text = "XX"
     End Sub
 End Class

@@ -95,8 +95,10 @@ Public Class 开机启动选择
             Me.Close()
 
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).
-                 DeleteValue(nameOfProgramsindow, True)
+            ' A Run value that is already gone is no error: autostart is off either way.
+            Using runKey = My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                runKey.DeleteValue(nameOfProgramsindow, False)
+            End Using
             MsgBox("已成功取消自启!")
             power = "false"
             WriteINI("shegui", "power", power, setinipath)

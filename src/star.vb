@@ -77,12 +77,20 @@ Public Class star
     Private Sub star_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         myWebClient = New WebClient()
         AddHandler myWebClient.DownloadProgressChanged, AddressOf ShowDownProgress
+        AddHandler myWebClient.DownloadFileCompleted, AddressOf DownloadEnded
         DownLoadFiles()
     End Sub
     Private Sub ShowDownProgress(sender As Object, e As DownloadProgressChangedEventArgs)
         On Error Resume Next
         Me.Invoke(New Action(Of Integer)(Sub(i) ProgressBar1.Value = i), e.ProgressPercentage)
         If e.ProgressPercentage = 100 Then
+            Form1.Show()
+            Me.Close()
+        End If
+    End Sub
+    ' A background that fails or comes without its size never reaches 100: its end opens the main form too.
+    Private Sub DownloadEnded(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
+        If Not IsDisposed Then
             Form1.Show()
             Me.Close()
         End If

@@ -77,6 +77,7 @@ Public Class RuleTests
                                  My.Computer.Clipboard.SetText("http://icons.example/")
                                  Return f
                              End Function)
+        File.Delete(Folder & "favicon\favicon-16.ico")
         Fire(extractor, "Button1_Click")
         Assert.Equal("http://icons.example/", OnUI(Function() extractor.TextBox1.Text))
         Fire(extractor, "Button2_Click")
@@ -85,7 +86,12 @@ Public Class RuleTests
         Fire(extractor, "Button5_Click")
         Assert.Equal("提取成功", OnUI(Function() extractor.TextBox1.Text))
         Assert.Equal(File.ReadAllBytes(Folder & "favicon\favicon-32.ico").Length, New FileInfo("../../stubs/www/icons.example/img/favicon-32.ico").Length)
+        ' The page's second link, "/img/favicon-16.ico", is read from its own line and taken from the page's site.
+        Assert.True(File.Exists(Folder & "favicon\favicon-16.ico"))
         Assert.Equal({Folder & "favicon\"}, Opened(Sub() Fire(extractor, "Button3_Click")))
+        OnUI(Sub() extractor.TextBox1.Text = "icons.example")
+        Fire(extractor, "Button5_Click")
+        Assert.Equal("这网站太牛了，设鬼也无能为力", OnUI(Function() extractor.TextBox1.Text))
         Fire(extractor, "form1_MouseClick", New MouseEventArgs(MouseButtons.Middle, 1, 0, 0, 0))
         Assert.False(OnUI(Function() extractor.Visible))
     End Sub
@@ -118,6 +124,8 @@ Public Class RuleTests
             Assert.Equal(If(wanted, Application.ExecutablePath, Nothing), run.GetValue(name))
             Assert.Equal(If(wanted, "true", "false"), main.GetINI("shegui", "power", "", Folder & "shegui.ini"))
             Assert.Equal(If(wanted, "开机启动设置(开)", "开机启动设置(关)"), OnUI(Function() main.开机启动设置MenuItem1.Text))
+            ' An entry removed behind the program's back does not stop turning autostart off.
+            If wanted Then run.DeleteValue(name)
         Next
         ' 取消 puts the box back to the saved state.
         Post(Sub() main.开机启动设置MenuItem1.PerformClick())

@@ -9,6 +9,17 @@ Public Class StartTests
             Assert.True(File.Exists(Folder & name), name)
         Next
         Assert.False(OnUI(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) TypeOf f Is 设鬼搜索.star)))
+        ' A background the server does not have still ends the splash.
+        Dim served = "../../stubs/www/sgsearch/bg.jpg", kept = File.ReadAllBytes(Folder & "bg.jpg")
+        File.Move(served, served & ".kept")
+        Try
+            Dim splash = OnUI(Function() New 设鬼搜索.star())
+            OnUI(Sub() splash.Show())
+            Assert.True(Until(Function() splash.IsDisposed, 20))
+        Finally
+            File.Move(served & ".kept", served)
+            File.WriteAllBytes(Folder & "bg.jpg", kept)
+        End Try
     End Sub
 
     <Fact>
