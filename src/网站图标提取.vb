@@ -2,7 +2,7 @@ Option Compare Text
 Imports System.IO
 Imports System.Text
 Public Class 网站图标提取
-    Public l, t, c, d As Integer
+    Public l, t, mouseX, mouseY As Integer
 
     Private Declare Ansi Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
     Private Declare Ansi Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
@@ -12,17 +12,17 @@ Public Class 网站图标提取
     ''' This stores the press point in the coordinates of the control that raised the event. The
     ''' move handler then shifts the form by the offset from that point.
     ''' </summary>
-    Private Sub Frm1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseDown, Panel1.MouseDown, Me.MouseDown, Label3.MouseDown
-        c = e.X
-        d = e.Y
+    Private Sub 网站图标提取_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseDown, Panel1.MouseDown, Me.MouseDown, Label3.MouseDown
+        mouseX = e.X
+        mouseY = e.Y
     End Sub
 
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseMove, Panel1.MouseMove, Me.MouseMove, Label3.MouseMove
+    Private Sub 网站图标提取_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseMove, Panel1.MouseMove, Me.MouseMove, Label3.MouseMove
         ' When the pointer has not moved from the press point, there is no offset to apply.
-        If c = e.X And d = e.Y Then Return
+        If mouseX = e.X And mouseY = e.Y Then Return
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            Me.Left += e.X - c
-            Me.Top += e.Y - d
+            Me.Left += e.X - mouseX
+            Me.Top += e.Y - mouseY
         End If
     End Sub
 
@@ -38,19 +38,18 @@ Public Class 网站图标提取
         If Button6.BackgroundImage IsNot Nothing Then Button6.BackgroundImage.Dispose()
         Button6.BackgroundImage = Nothing
         On Error Resume Next
-        Dim ip As String
+        Dim faviconUrl As String
         Dim wc As New Net.WebClient
-        Dim faviconurla = TextBox1.Text
-        Dim favicon_uri1 As String = Split(faviconurla, "//")(0)
-        Dim favicon_uri2 As String = Split(faviconurla, "//")(1)
-        Dim favicon_uri3 As String = Split(favicon_uri2, "/")(0)
-        Dim favicon_uri As String = favicon_uri1 + "//" + favicon_uri3
+        Dim scheme As String = Split(TextBox1.Text, "//")(0)
+        Dim hostAndPath As String = Split(TextBox1.Text, "//")(1)
+        Dim host As String = Split(hostAndPath, "/")(0)
+        Dim siteRoot As String = scheme + "//" + host
 
 
         ' Only the fixed site-root path is tried here. Icons linked from elsewhere need the
         ' page-source mode.
-        ip = favicon_uri + "/favicon.ico"
-        If My.Computer.Network.Ping(ip) Then
+        faviconUrl = siteRoot + "/favicon.ico"
+        If My.Computer.Network.Ping(faviconUrl) Then
 
 
             If My.Computer.FileSystem.DirectoryExists(path + "\设鬼搜索初始化\favicon\") Then
@@ -58,10 +57,10 @@ Public Class 网站图标提取
 
                 ' The file is named after the host, e.g. "example.com.ico". A second fetch of the
                 ' same host overwrites it.
-                wc.DownloadFile(ip, path + "\设鬼搜索初始化\favicon\" + favicon_uri3 + ".ico")
-                If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + favicon_uri3 + ".ico") Then
+                wc.DownloadFile(faviconUrl, path + "\设鬼搜索初始化\favicon\" + host + ".ico")
+                If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + host + ".ico") Then
 
-                    Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + favicon_uri3 + ".ico")
+                    Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + host + ".ico")
                     Button6.Text = ""
                 Else
 
@@ -74,10 +73,10 @@ Public Class 网站图标提取
             Else
 
                 System.IO.Directory.CreateDirectory(path + "\设鬼搜索初始化\favicon\")
-                wc.DownloadFile(ip, path + "\设鬼搜索初始化\favicon\" + favicon_uri3 + ".ico")
-                If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + favicon_uri3 + ".ico") Then
+                wc.DownloadFile(faviconUrl, path + "\设鬼搜索初始化\favicon\" + host + ".ico")
+                If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + host + ".ico") Then
 
-                    Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + favicon_uri3 + ".ico")
+                    Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + host + ".ico")
                     Button6.Text = ""
                 Else
 
@@ -92,8 +91,6 @@ Public Class 网站图标提取
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         On Error Resume Next
-        ' This local path hides the class field of the same value.
-        Dim path = Application.StartupPath
 
         If My.Computer.FileSystem.DirectoryExists(path) Then
             Button3.Enabled = True
@@ -106,7 +103,7 @@ Public Class 网站图标提取
     ''' <summary>
     ''' A middle click closes the form, as the title bar text says.
     ''' </summary>
-    Private Sub form1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseClick, Me.MouseClick, Label1.MouseClick
+    Private Sub 网站图标提取_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseClick, Me.MouseClick, Label1.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Middle Then
             Me.Close()
         End If
@@ -130,7 +127,7 @@ Public Class 网站图标提取
         Button6.BackgroundImage = Nothing
         ' An address that cannot be read gives the same message as an icon that cannot be fetched.
         On Error GoTo 读取失败
-        Dim sHTMLall, oneLine, sTmp2 As String '声明3个字符串变量，以存储读取的源码，暂时读取的一行代码，临时存储的源码中所需的某行符号的文字
+        Dim sHTMLall, oneLine, faviconLink As String '声明3个字符串变量，以存储读取的源码，暂时读取的一行代码，临时存储的源码中所需的某行符号的文字
         Dim wc As New Net.WebClient
         ' The page is always decoded as UTF-8, whatever charset the page declares.
         Dim reader As New StreamReader(wc.OpenRead(TextBox1.Text), Encoding.UTF8)
@@ -139,11 +136,9 @@ Public Class 网站图标提取
         RichTextBox1.Text = sHTMLall '将所读源码填入文本控件
         reader.Close() '关闭读取
 
-        Dim html As String
         Dim wc2 As New Net.WebClient
         ' A link without its site, such as "/img/a.ico" or "//host/a.ico", is taken from the page's address.
         wc2.BaseAddress = TextBox1.Text
-        html = RichTextBox1.Text
 
         Dim sRows, X As Integer
 
@@ -159,26 +154,26 @@ Public Class 网站图标提取
                 If InStr(oneLine, "href=""") Then
                     ' For `<link rel="icon" href="/img/a.ico">`, the text after href=" is taken,
                     ' then cut at the next quote, giving "/img/a.ico".
-                    sTmp2 = Split(oneLine, "href=""", Compare:=CompareMethod.Text)(1)
-                    sTmp2 = Split(sTmp2, """", Compare:=CompareMethod.Text)(0)
+                    faviconLink = Split(oneLine, "href=""", Compare:=CompareMethod.Text)(1)
+                    faviconLink = Split(faviconLink, """", Compare:=CompareMethod.Text)(0)
 
                 ElseIf InStr(oneLine, "href='") Then
-                    sTmp2 = Split(oneLine, "href='", Compare:=CompareMethod.Text)(1)
-                    sTmp2 = Split(sTmp2, "'", Compare:=CompareMethod.Text)(0)
+                    faviconLink = Split(oneLine, "href='", Compare:=CompareMethod.Text)(1)
+                    faviconLink = Split(faviconLink, "'", Compare:=CompareMethod.Text)(0)
 
                 End If
                 ' Under Option Compare Text this test also accepts "HTTP" or "Http".
-                If Strings.Left(sTmp2, 4) = "http" Then
+                If Strings.Left(faviconLink, 4) = "http" Then
 
 
                     If My.Computer.FileSystem.DirectoryExists(path + "\设鬼搜索初始化\favicon\") Then
 
 
-                        wc2.DownloadFile(sTmp2, path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2))
-                        If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2)) Then
+                        wc2.DownloadFile(faviconLink, path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
+                        If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink)) Then
 
                             TextBox1.Text = "提取成功"
-                            Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2))
+                            Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
                             Button6.Text = ""
                         Else
                             TextBox1.Text = "这网站太牛了，设鬼也无能为力"
@@ -188,11 +183,11 @@ Public Class 网站图标提取
                     Else
 
                         System.IO.Directory.CreateDirectory(path + "\设鬼搜索初始化\favicon\")
-                        wc2.DownloadFile(sTmp2, path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2))
-                        If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2)) Then
+                        wc2.DownloadFile(faviconLink, path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
+                        If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink)) Then
 
                             TextBox1.Text = "提取成功"
-                            Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2))
+                            Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
                             Button6.Text = ""
                         Else
                             TextBox1.Text = "这网站太牛了，设鬼也无能为力"
@@ -204,11 +199,11 @@ Public Class 网站图标提取
                 Else
                     If My.Computer.FileSystem.DirectoryExists(path + "\设鬼搜索初始化\favicon\") Then
 
-                        wc2.DownloadFile(sTmp2, path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2))
-                        If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2)) Then
+                        wc2.DownloadFile(faviconLink, path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
+                        If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink)) Then
 
                             TextBox1.Text = "提取成功"
-                            Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2))
+                            Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
                             Button6.Text = ""
                         Else
                             TextBox1.Text = "这网站太牛了，设鬼也无能为力"
@@ -218,11 +213,11 @@ Public Class 网站图标提取
                     Else
 
                         System.IO.Directory.CreateDirectory(path + "\设鬼搜索初始化\favicon\")
-                        wc2.DownloadFile(sTmp2, path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2))
-                        If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2)) Then
+                        wc2.DownloadFile(faviconLink, path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
+                        If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink)) Then
 
                             TextBox1.Text = "提取成功"
-                            Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + GetFileName(sTmp2))
+                            Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
                             Button6.Text = ""
                         Else
                             TextBox1.Text = "这网站太牛了，设鬼也无能为力"

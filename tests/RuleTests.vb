@@ -92,7 +92,7 @@ Public Class RuleTests
         OnUI(Sub() extractor.TextBox1.Text = "icons.example")
         Fire(extractor, "Button5_Click")
         Assert.Equal("这网站太牛了，设鬼也无能为力", OnUI(Function() extractor.TextBox1.Text))
-        Fire(extractor, "form1_MouseClick", New MouseEventArgs(MouseButtons.Middle, 1, 0, 0, 0))
+        Fire(extractor, "网站图标提取_MouseClick", New MouseEventArgs(MouseButtons.Middle, 1, 0, 0, 0))
         Assert.False(OnUI(Function() extractor.Visible))
     End Sub
 
