@@ -21,19 +21,13 @@ Public Class 开机启动选择
 
 
     Public Function GetINI(ByVal Section As String, ByVal AppName As String, ByVal lpDefault As String, ByVal FileName As String) As String
-        Dim lReturn As Long, sSection As String, sAppName As String
-        Dim sDefault As String, sReturn As String, lLen As Long, sFileName As String
+        Dim sReturn As String
 
-        sSection = Section
-        sAppName = AppName
-        sDefault = lpDefault
         ' The API fills this 256-character buffer and ends the value with a NUL; the text before
         ' the first NUL is returned, so values over 255 characters are cut.
         sReturn = LSet(sReturn, 256)
-        lLen = Len(sReturn)
-        sFileName = FileName
 
-        lReturn = GetPrivateProfileString(sSection, sAppName, sDefault, sReturn, lLen, sFileName)
+        GetPrivateProfileString(Section, AppName, lpDefault, sReturn, Len(sReturn), FileName)
 
         GetINI = Microsoft.VisualBasic.Left$(sReturn, InStr(sReturn, Chr(0), CompareMethod.Text) - 1)
     End Function
@@ -44,17 +38,7 @@ Public Class 开机启动选择
     ''' Returns the API result: nonzero on success, zero if the file could not be written.
     ''' </summary>
     Public Function WriteINI(ByVal Section As String, ByVal AppName As String, ByVal lpDefault As String, ByVal FileName As String) As Long
-        Dim lReturn As Long, sSection As String, sAppName As String
-        Dim sDefault As String, sFileName As String
-
-        sSection = Section
-        sAppName = AppName
-        sDefault = lpDefault
-        sFileName = FileName
-
-        lReturn = WritePrivateProfileString(sSection, sAppName, sDefault, sFileName)
-
-        WriteINI = lReturn
+        WriteINI = WritePrivateProfileString(Section, AppName, lpDefault, FileName)
     End Function
 
 
@@ -78,13 +62,13 @@ Public Class 开机启动选择
 
         Dim power = ""
         Dim nameOfSelf As String = Application.ExecutablePath
-        Dim nameOfProgramsindow = My.Computer.FileSystem.GetName(nameOfSelf)
+        Dim nameOfProgram = My.Computer.FileSystem.GetName(nameOfSelf)
 
         If CheckBox1.CheckState = CheckState.Checked Then
 
             MsgBox("程序将设置开机启动，若是首次设置，防御软件会弹出提示窗口," & vbCrLf & "请选择 ""允许程序所有操作 ""即可。")
             ' The Run value is named after the executable's file name and holds its full path.
-            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Run", nameOfProgramsindow, nameOfSelf)
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Run", nameOfProgram, nameOfSelf)
 
             MsgBox("恭喜！开机启动设置成功")
             power = "true"
@@ -97,7 +81,7 @@ Public Class 开机启动选择
         Else
             ' A Run value that is already gone is no error: autostart is off either way.
             Using runKey = My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
-                runKey.DeleteValue(nameOfProgramsindow, False)
+                runKey.DeleteValue(nameOfProgram, False)
             End Using
             MsgBox("已成功取消自启!")
             power = "false"
@@ -121,15 +105,15 @@ Public Class 开机启动选择
             CheckBox1.CheckState = CheckState.Unchecked
             Label3.Text = "false"
         End If
-        Dim wushengzhangshi As String
+        Dim choice As String
         ' The checkbox was just set from the same value as Label3, so on load they always match
         ' and OK starts disabled.
         If CheckBox1.CheckState = CheckState.Checked Then
-            wushengzhangshi = "true"
+            choice = "true"
         Else
-            wushengzhangshi = "false"
+            choice = "false"
         End If
-        If wushengzhangshi = Label3.Text Then
+        If choice = Label3.Text Then
             Button33.Enabled = False
         Else
             Button33.Enabled = True
@@ -138,14 +122,14 @@ Public Class 开机启动选择
     End Sub
 
     Private Sub CheckBox1_CheckStateChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckStateChanged
-        Dim wushengzhangshi As String
+        Dim choice As String
         If CheckBox1.CheckState = CheckState.Checked Then
-            wushengzhangshi = "true"
+            choice = "true"
         Else
-            wushengzhangshi = "false"
+            choice = "false"
         End If
 
-        If wushengzhangshi = Label3.Text Then
+        If choice = Label3.Text Then
             Button33.Enabled = False
         Else
             Button33.Enabled = True
