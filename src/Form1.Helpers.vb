@@ -959,12 +959,12 @@ Partial Public Class Form1
         While (True)
             Dim hwnd As IntPtr = 0
             Dim hwndChild As IntPtr = 0
-            Dim param As String = "Internet Explorer_TridentDlgFrame"
-            Dim keywords As String = "Internet Explorer 脚本错误"
+            Dim className As String = "Internet Explorer_TridentDlgFrame"
+            Dim title As String = "Internet Explorer 脚本错误"
             ' With 0 as the parent, only top-level windows are searched. The class name and the
             ' whole window title must both match, so a pop-up whose title differs, for example on
             ' a differently localised system, is not found.
-            hwnd = FindWindowEx(0, 0, param, keywords)
+            hwnd = FindWindowEx(0, 0, className, title)
             If (hwnd.ToInt64() > 0) Then
                 ' Message 16 is WM_CLOSE. It asks the window to close as if its close box were
                 ' clicked. Only the first matching window is closed per pass; any further ones are
@@ -972,25 +972,25 @@ Partial Public Class Form1
                 SendMessage(hwnd, 16, 0, 0)
             End If
 
-            param = "#32770"
-            keywords = "来自网页的消息"
-            hwnd = FindWindowEx(0, 0, param, keywords)
+            className = "#32770"
+            title = "来自网页的消息"
+            hwnd = FindWindowEx(0, 0, className, title)
             If (hwnd.ToInt64() > 0) Then
                 SendMessage(hwnd, 16, 0, 0)
             End If
 
             ' A Nothing class name makes FindWindowEx match on the title alone, whatever the
             ' window class.
-            param = Nothing
-            keywords = "设鬼搜索.exe - 系统错误"
-            hwnd = FindWindowEx(0, 0, param, keywords)
+            className = Nothing
+            title = "设鬼搜索.exe - 系统错误"
+            hwnd = FindWindowEx(0, 0, className, title)
             If (hwnd.ToInt64() > 0) Then
                 SendMessage(hwnd, 16, 0, 0)
             End If
 
-            param = Nothing
-            keywords = "设鬼搜索: 设鬼搜索.exe - 系统错误"
-            hwnd = FindWindowEx(0, 0, param, keywords)
+            className = Nothing
+            title = "设鬼搜索: 设鬼搜索.exe - 系统错误"
+            hwnd = FindWindowEx(0, 0, className, title)
             If (hwnd.ToInt64() > 0) Then
                 SendMessage(hwnd, 16, 0, 0)
             End If

@@ -30,11 +30,11 @@ Partial Public Class Form1
             ' The page needs an element whose id or name is key. A page without it, such as an
             ' error or redirect page, is passed over and the label waits for the next page.
             WebBrowser1.Document.All("key").SetAttribute("value", sosuotxt.Text)  'key为输入框的id ，一开始设置再继续
-            For Each element66 As HtmlElement In WebBrowser1.Document.GetElementsByTagName("input")
+            For Each element As HtmlElement In WebBrowser1.Document.GetElementsByTagName("input")
                 ' Option Compare Text makes this match ignore case. It still has to equal the
                 ' whole class attribute, so a button with any extra class is not found.
-                If element66.GetAttribute("classname") = "mx_sobtn r" Then
-                    element66.InvokeMember("click")
+                If element.GetAttribute("classname") = "mx_sobtn r" Then
+                    element.InvokeMember("click")
                     Exit For
                 End If
             Next
@@ -52,12 +52,12 @@ Partial Public Class Form1
             ' Every input with class searchInput gets the query and causes a click on the first
             ' searchBtn, because the outer loop has no Exit For. If there is no searchInput,
             ' nothing is clicked.
-            For Each element66 As HtmlElement In WebBrowser1.Document.GetElementsByTagName("input")
-                If element66.GetAttribute("classname") = "searchInput" Then
-                    element66.SetAttribute("value", sosuotxt.Text)
-                    For Each element67 As HtmlElement In WebBrowser1.Document.GetElementsByTagName("input")
-                        If element67.GetAttribute("classname") = "searchBtn" Then
-                            element67.InvokeMember("click")
+            For Each element As HtmlElement In WebBrowser1.Document.GetElementsByTagName("input")
+                If element.GetAttribute("classname") = "searchInput" Then
+                    element.SetAttribute("value", sosuotxt.Text)
+                    For Each searchButton As HtmlElement In WebBrowser1.Document.GetElementsByTagName("input")
+                        If searchButton.GetAttribute("classname") = "searchBtn" Then
+                            searchButton.InvokeMember("click")
                             Exit For
                         End If
                     Next
@@ -79,9 +79,9 @@ Partial Public Class Form1
 
             ' Same field id and button class as the 3D模型云 search.
             WebBrowser1.Document.All("key").SetAttribute("value", sosuotxt.Text)  'key为输入框的id ，一开始设置再继续
-            For Each element66 As HtmlElement In WebBrowser1.Document.GetElementsByTagName("input")
-                If element66.GetAttribute("classname") = "mx_sobtn r" Then
-                    element66.InvokeMember("click")
+            For Each element As HtmlElement In WebBrowser1.Document.GetElementsByTagName("input")
+                If element.GetAttribute("classname") = "mx_sobtn r" Then
+                    element.InvokeMember("click")
                     Exit For
                 End If
             Next

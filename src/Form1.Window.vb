@@ -19,43 +19,42 @@ Partial Public Class Form1
     Private Sub firstopen()
         If My.Computer.FileSystem.FileExists(appath & "\设鬼搜索初始化\设鬼升级组件.exe") Then
         Else
-            x.DownloadFile("http://files.example/sgsearch/设鬼升级组件.exe", appath & "\设鬼搜索初始化\设鬼升级组件.exe")
+            downloader.DownloadFile("http://files.example/sgsearch/设鬼升级组件.exe", appath & "\设鬼搜索初始化\设鬼升级组件.exe")
         End If
 
-        x.DownloadFile("http://files.example/sgsearch/bg2.jpg", appath & "\设鬼搜索初始化\bg2.jpg")
-        x.DownloadFile("http://files.example/sgsearch/bg3.jpg", appath & "\设鬼搜索初始化\bg3.jpg")
-        x.DownloadFile("http://files.example/sgsearch/bg4.jpg", appath & "\设鬼搜索初始化\bg4.jpg")
-        x.DownloadFile("http://files.example/sgsearch/bg5.jpg", appath & "\设鬼搜索初始化\bg5.jpg")
-        x.DownloadFile("http://files.example/sgsearch/bg6.jpg", appath & "\设鬼搜索初始化\bg6.jpg")
-        x.DownloadFile("http://files.example/sgsearch/bg7.jpg", appath & "\设鬼搜索初始化\bg7.jpg")
-        x.DownloadFile("http://files.example/sgsearch/bg8.jpg", appath & "\设鬼搜索初始化\bg8.jpg")
-        x.DownloadFile("http://files.example/sgsearch/bg9.jpg", appath & "\设鬼搜索初始化\bg9.jpg")
-        x.DownloadFile("http://files.example/sgsearch/bg10.jpg", appath & "\设鬼搜索初始化\bg10.jpg")
+        downloader.DownloadFile("http://files.example/sgsearch/bg2.jpg", appath & "\设鬼搜索初始化\bg2.jpg")
+        downloader.DownloadFile("http://files.example/sgsearch/bg3.jpg", appath & "\设鬼搜索初始化\bg3.jpg")
+        downloader.DownloadFile("http://files.example/sgsearch/bg4.jpg", appath & "\设鬼搜索初始化\bg4.jpg")
+        downloader.DownloadFile("http://files.example/sgsearch/bg5.jpg", appath & "\设鬼搜索初始化\bg5.jpg")
+        downloader.DownloadFile("http://files.example/sgsearch/bg6.jpg", appath & "\设鬼搜索初始化\bg6.jpg")
+        downloader.DownloadFile("http://files.example/sgsearch/bg7.jpg", appath & "\设鬼搜索初始化\bg7.jpg")
+        downloader.DownloadFile("http://files.example/sgsearch/bg8.jpg", appath & "\设鬼搜索初始化\bg8.jpg")
+        downloader.DownloadFile("http://files.example/sgsearch/bg9.jpg", appath & "\设鬼搜索初始化\bg9.jpg")
+        downloader.DownloadFile("http://files.example/sgsearch/bg10.jpg", appath & "\设鬼搜索初始化\bg10.jpg")
 
         If My.Computer.FileSystem.FileExists(appath & "\设鬼搜索初始化\fastCapture.exe") Then
         Else
-            x.DownloadFile("http://files.example/sgsearch/fastCapture.exe", appath & "\设鬼搜索初始化\fastCapture.exe")
+            downloader.DownloadFile("http://files.example/sgsearch/fastCapture.exe", appath & "\设鬼搜索初始化\fastCapture.exe")
         End If
         If My.Computer.FileSystem.FileExists(appath & "\设鬼搜索初始化\FontViewOK.exe") Then
         Else
-            x.DownloadFile("http://files.example/sgsearch/FontViewOK.exe", appath & "\设鬼搜索初始化\FontViewOK.exe")
+            downloader.DownloadFile("http://files.example/sgsearch/FontViewOK.exe", appath & "\设鬼搜索初始化\FontViewOK.exe")
         End If
         If My.Computer.FileSystem.FileExists(appath & "\设鬼搜索初始化\GetColor.exe") Then
         Else
-            x.DownloadFile("http://files.example/sgsearch/GetColor.exe", appath & "\设鬼搜索初始化\GetColor.exe")
+            downloader.DownloadFile("http://files.example/sgsearch/GetColor.exe", appath & "\设鬼搜索初始化\GetColor.exe")
         End If
         If My.Computer.FileSystem.FileExists(appath & "\设鬼搜索初始化\screenpaint.exe") Then
         Else
-            x.DownloadFile("http://files.example/sgsearch/screenpaint.exe", appath & "\设鬼搜索初始化\screenpaint.exe")
+            downloader.DownloadFile("http://files.example/sgsearch/screenpaint.exe", appath & "\设鬼搜索初始化\screenpaint.exe")
         End If
     End Sub
 
     Private Sub checkstart()
-        Dim fn, ccheck, startcheck As String
+        Dim fn, nameOfProgram As String
         fn = Application.ExecutablePath
-        startcheck = My.Computer.FileSystem.GetName(fn)
-        ccheck = GetINI("shegui", "power", "", setinipath)
-        fn = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Run", startcheck, "")
+        nameOfProgram = My.Computer.FileSystem.GetName(fn)
+        fn = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Run", nameOfProgram, "")
         If fn = Application.ExecutablePath Then
             开机启动设置MenuItem1.Text = "开机启动设置(开)"
             WriteINI("shegui", "power", "true", setinipath)
@@ -75,8 +74,8 @@ Partial Public Class Form1
             Exit Sub
         End If
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            Me.Left = Me.Left + CInt(e.X - mouseX)
-            Me.Top = Me.Top + CInt(e.Y - mouseY)
+            Me.Left = Me.Left + e.X - mouseX
+            Me.Top = Me.Top + e.Y - mouseY
         End If
     End Sub
 
@@ -84,7 +83,7 @@ Partial Public Class Form1
         On Error Resume Next
         threadchk.Start()
         checkstartgo.Start()
-        RegisterHotKey(Me.Handle, 0, 1, 192)
+        RegisterHotKey(Me.Handle, 0, 1, Keys.Oemtilde)
         gPrivateFontCollection = New PrivateFontCollection()
         gPrivateFontCollection.AddFontFile(Application.StartupPath & "\设鬼搜索初始化\sheguifont.ttf")
         Dim a As FontFamily = New FontFamily("sheguifont", gPrivateFontCollection)
@@ -145,8 +144,7 @@ Partial Public Class Form1
         Dim MyShortcut As IWshRuntimeLibrary.IWshShortcut
         Dim DesktopPath As String
         Try
-            Dim checksn As String = appath & "\设鬼搜索初始化\sn.ini"
-            System.IO.File.Delete(checksn)
+            System.IO.File.Delete(snpath)
         Catch ex As Exception
         End Try
 
@@ -207,82 +205,59 @@ Partial Public Class Form1
         Dim shownImage As Image = Me.BackgroundImage
         If bgno.Text = 0 Then
             Me.BackgroundImage = Image.FromFile(appath & "\设鬼搜索初始化\bg.jpg")
-            Dim ttt As String = GetINI("sn", "author", "", snpath)
-            Label6.Text = ttt
-            Dim ttt2 As String = GetINI("sn", "authorlink", "", snpath)
-            bgno.Tag = ttt2
-            Dim tth As String = Label6.Text
-            If tth = "" Then
+            Label6.Text = GetINI("sn", "author", "", snpath)
+            bgno.Tag = GetINI("sn", "authorlink", "", snpath)
+            If Label6.Text = "" Then
                 Label6.Visible = False
             Else
                 Label6.Visible = True
             End If
         ElseIf bgno.Text = 1 Then
             Me.BackgroundImage = Image.FromFile(appath & "\设鬼搜索初始化\bg2.jpg")
-            Dim ttt As String = GetINI("sn", "author2", "", snpath)
-            Label6.Text = ttt
-            Dim ttt2 As String = GetINI("sn", "authorlink2", "", snpath)
-            bgno.Tag = ttt2
-            Dim tth As String = Label6.Text
-            If tth = "" Then
+            Label6.Text = GetINI("sn", "author2", "", snpath)
+            bgno.Tag = GetINI("sn", "authorlink2", "", snpath)
+            If Label6.Text = "" Then
                 Label6.Visible = False
             Else
                 Label6.Visible = True
             End If
         ElseIf bgno.Text = 3 Then
             Me.BackgroundImage = Image.FromFile(appath & "\设鬼搜索初始化\bg3.jpg")
-            Dim ttt As String = GetINI("sn", "author3", "", snpath)
-            Label6.Text = ttt
-            Dim ttt2 As String = GetINI("sn", "authorlink3", "", snpath)
-            bgno.Tag = ttt2
-            Dim tth As String = Label6.Text
-            If tth = "" Then
+            Label6.Text = GetINI("sn", "author3", "", snpath)
+            bgno.Tag = GetINI("sn", "authorlink3", "", snpath)
+            If Label6.Text = "" Then
                 Label6.Visible = False
             Else
                 Label6.Visible = True
             End If
         ElseIf bgno.Text = 5 Then
             Me.BackgroundImage = Image.FromFile(appath & "\设鬼搜索初始化\bg4.jpg")
-            Dim ttt As String = GetINI("sn", "author4", "", snpath)
-            Label6.Text = ttt
-            Dim ttt2 As String = GetINI("sn", "authorlink4", "", snpath)
-            bgno.Tag = ttt2
+            Label6.Text = GetINI("sn", "author4", "", snpath)
+            bgno.Tag = GetINI("sn", "authorlink4", "", snpath)
         ElseIf bgno.Text = 7 Then
             Me.BackgroundImage = Image.FromFile(appath & "\设鬼搜索初始化\bg5.jpg")
-            Dim ttt As String = GetINI("sn", "author5", "", snpath)
-            Label6.Text = ttt
-            Dim ttt2 As String = GetINI("sn", "authorlink5", "", snpath)
-            bgno.Tag = ttt2
+            Label6.Text = GetINI("sn", "author5", "", snpath)
+            bgno.Tag = GetINI("sn", "authorlink5", "", snpath)
         ElseIf bgno.Text = 9 Then
             Me.BackgroundImage = Image.FromFile(appath & "\设鬼搜索初始化\bg6.jpg")
-            Dim ttt As String = GetINI("sn", "author6", "", snpath)
-            Label6.Text = ttt
-            Dim ttt2 As String = GetINI("sn", "authorlink6", "", snpath)
-            bgno.Tag = ttt2
+            Label6.Text = GetINI("sn", "author6", "", snpath)
+            bgno.Tag = GetINI("sn", "authorlink6", "", snpath)
         ElseIf bgno.Text = 11 Then
             Me.BackgroundImage = Image.FromFile(appath & "\设鬼搜索初始化\bg7.jpg")
-            Dim ttt As String = GetINI("sn", "author7", "", snpath)
-            Label6.Text = ttt
-            Dim ttt2 As String = GetINI("sn", "authorlink7", "", snpath)
-            bgno.Tag = ttt2
+            Label6.Text = GetINI("sn", "author7", "", snpath)
+            bgno.Tag = GetINI("sn", "authorlink7", "", snpath)
         ElseIf bgno.Text = 13 Then
             Me.BackgroundImage = Image.FromFile(appath & "\设鬼搜索初始化\bg8.jpg")
-            Dim ttt As String = GetINI("sn", "author8", "", snpath)
-            Label6.Text = ttt
-            Dim ttt2 As String = GetINI("sn", "authorlink8", "", snpath)
-            bgno.Tag = ttt2
+            Label6.Text = GetINI("sn", "author8", "", snpath)
+            bgno.Tag = GetINI("sn", "authorlink8", "", snpath)
         ElseIf bgno.Text = 15 Then
             Me.BackgroundImage = Image.FromFile(appath & "\设鬼搜索初始化\bg9.jpg")
-            Dim ttt As String = GetINI("sn", "author9", "", snpath)
-            Label6.Text = ttt
-            Dim ttt2 As String = GetINI("sn", "authorlink9", "", snpath)
-            bgno.Tag = ttt2
+            Label6.Text = GetINI("sn", "author9", "", snpath)
+            bgno.Tag = GetINI("sn", "authorlink9", "", snpath)
         ElseIf bgno.Text = 17 Then
             Me.BackgroundImage = Image.FromFile(appath & "\设鬼搜索初始化\bg10.jpg")
-            Dim ttt As String = GetINI("sn", "author10", "", snpath)
-            Label6.Text = ttt
-            Dim ttt2 As String = GetINI("sn", "authorlink10", "", snpath)
-            bgno.Tag = ttt2
+            Label6.Text = GetINI("sn", "author10", "", snpath)
+            bgno.Tag = GetINI("sn", "authorlink10", "", snpath)
         End If
         ' The replaced picture is released, and the credit shows only when it has an author.
         If shownImage IsNot Nothing AndAlso Me.BackgroundImage IsNot shownImage Then shownImage.Dispose()

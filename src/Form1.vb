@@ -12,7 +12,7 @@ Partial Public Class Form1
     Dim appath As String = Application.StartupPath
     Dim setinipath As String = appath & "\设鬼搜索初始化\shegui.ini"
 
-    Dim x As New WebClient
+    Dim downloader As New WebClient
     Dim snpath As String = appath & "\设鬼搜索初始化\sn.ini"
     Dim bgi As Integer = -3
 
