@@ -4,7 +4,7 @@ Public Class star
     Dim appath As String = Application.StartupPath
     Dim snpath As String = appath & "\设鬼搜索初始化\sn.ini"
     Dim setinipath As String = appath & "\设鬼搜索初始化\shegui.ini"
-    Dim x As New WebClient
+    Dim downloader As New WebClient
     Dim chekfontgo As New Threading.Thread(AddressOf chekfont)
     Private Declare Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
     Private Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
@@ -19,13 +19,12 @@ Public Class star
     End Function
 
     Private Sub chekfont()
-        Dim y As New WebClient
-        Dim nfont, ofont, nfontpath As String
-        nfontpath = appath & "\设鬼搜索初始化\sn.ini"
-        nfont = GetINI("sn", "fontno", "", nfontpath)
+        Dim fontDownloader As New WebClient
+        Dim nfont, ofont As String
+        nfont = GetINI("sn", "fontno", "", snpath)
         ofont = GetINI("shegui", "fontno", "", setinipath)
         If My.Computer.FileSystem.FileExists(appath & "\设鬼搜索初始化\sheguifont.ttf") = True AndAlso nfont <> ofont Then
-            y.DownloadFile("http://www.designsearch.example/down/sheguifont.ttf", appath & "\设鬼搜索初始化\sheguifont.ttf")
+            fontDownloader.DownloadFile("http://www.designsearch.example/down/sheguifont.ttf", appath & "\设鬼搜索初始化\sheguifont.ttf")
             WriteINI("shegui", "fontno", nfont, setinipath)
         End If
     End Sub
@@ -35,23 +34,20 @@ Public Class star
         If My.Computer.FileSystem.DirectoryExists(appath & "\设鬼搜索初始化\") = False Then
             IO.Directory.CreateDirectory(appath & "\设鬼搜索初始化\")
             MsgBox("首次使用设鬼搜索，需完成初始化配置，" & Chr(13) & Chr(10) & "将在当前位置生成 " & Chr(34) & "设鬼搜索初始化" & Chr(34) & " 文件夹")
-            x.DownloadFile("http://www.designsearch.example/sgsearch/shegui.ini", appath & "\设鬼搜索初始化\shegui.ini")
+            downloader.DownloadFile("http://www.designsearch.example/sgsearch/shegui.ini", appath & "\设鬼搜索初始化\shegui.ini")
         ElseIf My.Computer.FileSystem.FileExists(appath & "\设鬼搜索初始化\shegui.ini") = False Then
-            x.DownloadFile("http://www.designsearch.example/sgsearch/shegui.ini", appath & "\设鬼搜索初始化\shegui.ini")
+            downloader.DownloadFile("http://www.designsearch.example/sgsearch/shegui.ini", appath & "\设鬼搜索初始化\shegui.ini")
         End If
-        Dim snfontset As String
-        Dim urlsn As String = "http://www.designsearch.example/sgsearch/searchSN.ini"
-        x.DownloadFile(urlsn, appath & "\设鬼搜索初始化\sn.ini")
+        downloader.DownloadFile("http://www.designsearch.example/sgsearch/searchSN.ini", appath & "\设鬼搜索初始化\sn.ini")
         If My.Computer.FileSystem.FileExists(appath & "\设鬼搜索初始化\sn.ini") = True Then
             Dim snfont As String = GetINI("sn", "fontno", "", snpath)
-            snfontset = GetINI("shegui", "fontno", "", setinipath)
             If My.Computer.FileSystem.FileExists(appath & "\设鬼搜索初始化\sheguifont.ttf") = True Then
                 chekfontgo.Start()
             Else
                 If My.Computer.FileSystem.DirectoryExists(appath & "\设鬼搜索初始化\") = False Then
                     IO.Directory.CreateDirectory(appath & "\设鬼搜索初始化\")
                 End If
-                x.DownloadFile("http://www.designsearch.example/down/sheguifont.ttf", appath & "\设鬼搜索初始化\sheguifont.ttf")
+                downloader.DownloadFile("http://www.designsearch.example/down/sheguifont.ttf", appath & "\设鬼搜索初始化\sheguifont.ttf")
                 WriteINI("shegui", "fontno", snfont, setinipath)
             End If
         End If
@@ -59,11 +55,11 @@ Public Class star
             Dim snno As String = GetINI("sn", "updateNo", "", snpath)
             Dim snonde As String = GetINI("shegui", "updateNo", "", setinipath)
             If snno <> snonde Then
-                x.DownloadFile("http://www.designsearch.example/sgsearch/设鬼升级组件.exe", appath & "\设鬼搜索初始化\设鬼升级组件.exe")
+                downloader.DownloadFile("http://www.designsearch.example/sgsearch/设鬼升级组件.exe", appath & "\设鬼搜索初始化\设鬼升级组件.exe")
                 WriteINI("shegui", "updateNo", snno, setinipath)
             End If
         Else
-            x.DownloadFile("http://www.designsearch.example/sgsearch/设鬼升级组件.exe", appath & "\设鬼搜索初始化\设鬼升级组件.exe")
+            downloader.DownloadFile("http://www.designsearch.example/sgsearch/设鬼升级组件.exe", appath & "\设鬼搜索初始化\设鬼升级组件.exe")
         End If
 
         myWebClient.DownloadFileAsync(New System.Uri("http://www.designsearch.example/sgsearch/bg.jpg"), appath & "\设鬼搜索初始化\bg.jpg")
