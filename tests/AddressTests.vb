@@ -1,4 +1,4 @@
-' Jobs 4, 6, 7, 8, 10 and 11: what the main window hands to the browser, and the double-click (show the desktop).
+' What the main window hands to the browser, and the double-click (show the desktop).
 <Collection("program")>
 Public Class AddressTests
 

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Microsoft.Win32
 
-' Jobs 3, 5, 7, 9, 12, 13, 15 and 22: the rules the main window and its tools rest on.
+' The rules the main window and its tools rest on.
 <Collection("program")>
 Public Class RuleTests
 

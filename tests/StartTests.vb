@@ -1,4 +1,4 @@
-' Jobs 1, 2 and 14: the splash, the main window and quitting.
+' The splash, the main window and quitting.
 <Collection("program")>
 Public Class StartTests
 

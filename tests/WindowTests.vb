@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 
-' Jobs 16, 17, 18, 19, 20 and 21: the windows the main window opens.
+' The windows the main window opens.
 <Collection("program")>
 Public Class WindowTests
 
