@@ -57,6 +57,8 @@ Public Class WindowTests
                  Forms.自定义网址.TextBox2.Text = url
                  Forms.自定义网址.Button33.PerformClick()
              End Sub)
+        ' The dialog must be closed before it is opened again.
+        Assert.True(Until(Function() Not Forms.自定义网址.Visible))
     End Sub
 
     <Fact>

@@ -58,8 +58,10 @@ Module Server
                 End If
                 Console.WriteLine(status & " " & request(1))
                 Dim type As String = If(file.EndsWith(".html"), "text/html; charset=utf-8", "application/octet-stream")
+                ' A client that came through a proxy reads Proxy-Connection, not Connection: without it Mono
+                ' keeps the closed connection for its next request, which then fails.
                 Dim head As Byte() = Encoding.ASCII.GetBytes("HTTP/1.1 " & status & vbCrLf & "Content-Type: " & type & vbCrLf &
-                    "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
+                    "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & "Proxy-Connection: close" & vbCrLf & vbCrLf)
                 stream.Write(head, 0, head.Length)
                 stream.Write(body, 0, body.Length)
             End Using
