@@ -50,15 +50,19 @@ Public Class WindowTests
     End Sub
 
     Private Sub AddSite(ByVal name As String, ByVal url As String)
-        Post(Sub() Fire(Forms.网址收藏夹, "Button1_Click"))
+        Dim returned As Boolean = False
+        Post(Sub()
+                 Fire(Forms.网址收藏夹, "Button1_Click")
+                 returned = True
+             End Sub)
         Assert.True(Until(Function() Forms.自定义网址.Visible))
         OnUI(Sub()
                  Forms.自定义网址.TextBox1.Text = name
                  Forms.自定义网址.TextBox2.Text = url
                  Forms.自定义网址.Button33.PerformClick()
              End Sub)
-        ' The dialog must be closed before it is opened again.
-        Assert.True(Until(Function() Not Forms.自定义网址.Visible))
+        ' The dialog's ShowDialog must have returned before it is opened again: Mono hides it first.
+        Assert.True(Until(Function() returned))
     End Sub
 
     <Fact>
@@ -86,7 +90,11 @@ Public Class WindowTests
         Ready()
         Fire(Forms.Form1, "网址收藏_Click")
         Dim before = OnUI(Function() Forms.Form1.GetINI("favorite", "count", "0", Folder & "favorite.ini"))
-        Post(Sub() Fire(Forms.网址收藏夹, "Button1_Click"))
+        Dim returned As Boolean = False
+        Post(Sub()
+                 Fire(Forms.网址收藏夹, "Button1_Click")
+                 returned = True
+             End Sub)
         Assert.True(Until(Function() Forms.自定义网址.Visible))
         Post(Sub()
                  Forms.自定义网址.TextBox1.Text = "站酷"
@@ -95,6 +103,7 @@ Public Class WindowTests
              End Sub)
         Assert.NotEmpty(MessageBoxes())
         OnUI(Sub() Forms.自定义网址.Button1.PerformClick())
+        Assert.True(Until(Function() returned))
         Assert.Equal(before, OnUI(Function() Forms.Form1.GetINI("favorite", "count", "0", Folder & "favorite.ini")))
     End Sub
 
