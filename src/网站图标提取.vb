@@ -162,72 +162,34 @@ Public Class 网站图标提取
                     faviconLink = Split(faviconLink, "'", Compare:=CompareMethod.Text)(0)
 
                 End If
-                ' Under Option Compare Text this test also accepts "HTTP" or "Http".
-                If Strings.Left(faviconLink, 4) = "http" Then
+                If My.Computer.FileSystem.DirectoryExists(path + "\设鬼搜索初始化\favicon\") Then
 
 
-                    If My.Computer.FileSystem.DirectoryExists(path + "\设鬼搜索初始化\favicon\") Then
+                    wc2.DownloadFile(faviconLink, path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
+                    If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink)) Then
 
-
-                        wc2.DownloadFile(faviconLink, path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
-                        If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink)) Then
-
-                            TextBox1.Text = "提取成功"
-                            Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
-                            Button6.Text = ""
-                        Else
-                            TextBox1.Text = "这网站太牛了，设鬼也无能为力"
-                            Button6.BackgroundImage = Nothing
-                            Button6.Text = "XX"
-                        End If
+                        TextBox1.Text = "提取成功"
+                        Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
+                        Button6.Text = ""
                     Else
-
-                        System.IO.Directory.CreateDirectory(path + "\设鬼搜索初始化\favicon\")
-                        wc2.DownloadFile(faviconLink, path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
-                        If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink)) Then
-
-                            TextBox1.Text = "提取成功"
-                            Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
-                            Button6.Text = ""
-                        Else
-                            TextBox1.Text = "这网站太牛了，设鬼也无能为力"
-                            Button6.BackgroundImage = Nothing
-                            Button6.Text = "XX"
-                        End If
+                        TextBox1.Text = "这网站太牛了，设鬼也无能为力"
+                        Button6.BackgroundImage = Nothing
+                        Button6.Text = "XX"
                     End If
-
                 Else
-                    If My.Computer.FileSystem.DirectoryExists(path + "\设鬼搜索初始化\favicon\") Then
 
-                        wc2.DownloadFile(faviconLink, path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
-                        If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink)) Then
+                    System.IO.Directory.CreateDirectory(path + "\设鬼搜索初始化\favicon\")
+                    wc2.DownloadFile(faviconLink, path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
+                    If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink)) Then
 
-                            TextBox1.Text = "提取成功"
-                            Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
-                            Button6.Text = ""
-                        Else
-                            TextBox1.Text = "这网站太牛了，设鬼也无能为力"
-                            Button6.BackgroundImage = Nothing
-                            Button6.Text = "XX"
-                        End If
+                        TextBox1.Text = "提取成功"
+                        Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
+                        Button6.Text = ""
                     Else
-
-                        System.IO.Directory.CreateDirectory(path + "\设鬼搜索初始化\favicon\")
-                        wc2.DownloadFile(faviconLink, path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
-                        If My.Computer.FileSystem.FileExists(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink)) Then
-
-                            TextBox1.Text = "提取成功"
-                            Button6.BackgroundImage = System.Drawing.Bitmap.FromFile(path + "\设鬼搜索初始化\favicon\" + GetFileName(faviconLink))
-                            Button6.Text = ""
-                        Else
-                            TextBox1.Text = "这网站太牛了，设鬼也无能为力"
-                            Button6.BackgroundImage = Nothing
-                            Button6.Text = "XX"
-                        End If
-
-
+                        TextBox1.Text = "这网站太牛了，设鬼也无能为力"
+                        Button6.BackgroundImage = Nothing
+                        Button6.Text = "XX"
                     End If
-
                 End If
 
             End If
