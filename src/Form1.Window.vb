@@ -207,29 +207,14 @@ Partial Public Class Form1
             Me.BackgroundImage = Image.FromFile(appath & "\设鬼搜索初始化\bg.jpg")
             Label6.Text = GetINI("sn", "author", "", snpath)
             bgno.Tag = GetINI("sn", "authorlink", "", snpath)
-            If Label6.Text = "" Then
-                Label6.Visible = False
-            Else
-                Label6.Visible = True
-            End If
         ElseIf bgno.Text = 1 Then
             Me.BackgroundImage = Image.FromFile(appath & "\设鬼搜索初始化\bg2.jpg")
             Label6.Text = GetINI("sn", "author2", "", snpath)
             bgno.Tag = GetINI("sn", "authorlink2", "", snpath)
-            If Label6.Text = "" Then
-                Label6.Visible = False
-            Else
-                Label6.Visible = True
-            End If
         ElseIf bgno.Text = 3 Then
             Me.BackgroundImage = Image.FromFile(appath & "\设鬼搜索初始化\bg3.jpg")
             Label6.Text = GetINI("sn", "author3", "", snpath)
             bgno.Tag = GetINI("sn", "authorlink3", "", snpath)
-            If Label6.Text = "" Then
-                Label6.Visible = False
-            Else
-                Label6.Visible = True
-            End If
         ElseIf bgno.Text = 5 Then
             Me.BackgroundImage = Image.FromFile(appath & "\设鬼搜索初始化\bg4.jpg")
             Label6.Text = GetINI("sn", "author4", "", snpath)
