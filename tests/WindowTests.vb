@@ -49,20 +49,26 @@ Public Class WindowTests
                                 End Function))
     End Sub
 
-    Private Sub AddSite(ByVal name As String, ByVal url As String)
+    ' Opens the custom-address dialog as its button does; the result tells when its ShowDialog has
+    ' returned, which must come before the dialog is opened again (Mono hides it first).
+    Private Function OpenCustomAddress() As Func(Of Boolean)
         Dim returned As Boolean = False
         Post(Sub()
                  Fire(Forms.网址收藏夹, "Button1_Click")
                  returned = True
              End Sub)
         Assert.True(Until(Function() Forms.自定义网址.Visible))
+        Return Function() returned
+    End Function
+
+    Private Sub AddSite(ByVal name As String, ByVal url As String)
+        Dim returned = OpenCustomAddress()
         OnUI(Sub()
                  Forms.自定义网址.TextBox1.Text = name
                  Forms.自定义网址.TextBox2.Text = url
                  Forms.自定义网址.Button33.PerformClick()
              End Sub)
-        ' The dialog's ShowDialog must have returned before it is opened again: Mono hides it first.
-        Assert.True(Until(Function() returned))
+        Assert.True(Until(returned))
     End Sub
 
     <Fact>
@@ -90,12 +96,7 @@ Public Class WindowTests
         Ready()
         Fire(Forms.Form1, "网址收藏_Click")
         Dim before = OnUI(Function() Forms.Form1.GetINI("favorite", "count", "0", Folder & "favorite.ini"))
-        Dim returned As Boolean = False
-        Post(Sub()
-                 Fire(Forms.网址收藏夹, "Button1_Click")
-                 returned = True
-             End Sub)
-        Assert.True(Until(Function() Forms.自定义网址.Visible))
+        Dim returned = OpenCustomAddress()
         Post(Sub()
                  Forms.自定义网址.TextBox1.Text = "站酷"
                  Forms.自定义网址.TextBox2.Text = ""
@@ -103,7 +104,7 @@ Public Class WindowTests
              End Sub)
         Assert.NotEmpty(MessageBoxes())
         OnUI(Sub() Forms.自定义网址.Button1.PerformClick())
-        Assert.True(Until(Function() returned))
+        Assert.True(Until(returned))
         Assert.Equal(before, OnUI(Function() Forms.Form1.GetINI("favorite", "count", "0", Folder & "favorite.ini")))
     End Sub
 
